@@ -1,0 +1,301 @@
+''' <summary>
+''' Premises window: the left fields add a new premises, the grid picks one, and the right fields
+''' edit the selected row.
+''' </summary>
+Public Class locales
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' An empty description blocks the insert.
+        If descdepartamento.Text = "" Then
+            MsgBox("Introduzca Descripcion del Local, por favor")
+        Else
+            ' The fields are cleared only after nuevolocal returns, so they still hold the entered
+            ' values during the call.
+            form1.nuevolocal()
+            cod.Text = ""
+            descdepartamento.Text = ""
+            ' These match the designer defaults and the MaxLength of 4 and 12.
+            C_INST.Text = "0000"
+            K_MIFARE.Text = "FFFFFFFFFFFF"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This load is repeated in the CellClick, CellContentClick, CellDoubleClick and
+    ''' CellContentDoubleClick handlers, so a change must go into all four. Clicking a cell's
+    ''' content raises both CellClick and CellContentClick, so the row loads twice.
+    ''' </summary>
+    Private Sub DataGrid2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellClick
+        ' The header row has index -1 and is skipped.
+        If e.RowIndex >= 0 Then
+            Dim row As DataGridViewRow
+            row = Me.DataGrid2.Rows(e.RowIndex)
+            ' The first column is used as the row's ID.
+            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim Abierto As Boolean = True
+            If Not form1.DBCon Is Nothing Then
+                ' Open throws if the connection is already open, so it is closed first.
+                form1.DBCon.Close()
+            End If
+
+            form1.DBCon.Open()
+            Try
+
+                ' These defaults stay if no row matches the ID.
+                C_INSTM.Text = "0000"
+                K_MIFM.Text = "FFFFFFFFFFFF"
+
+
+            Catch myerror As MySql.Data.MySqlClient.MySqlException
+                MsgBox(myerror.Message.ToString)
+                Abierto = False
+            End Try
+            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+
+
+            Grabar.Connection = form1.DBCon
+
+            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            ' Str puts a leading space before non-negative numbers; for example, Str(7) gives "
+            ' 7".
+            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+
+            Grabar.CommandType = CommandType.Text
+            Dim reader As IDataReader
+
+            Try
+                reader = Grabar.ExecuteReader()
+                ' If several rows match, the last one read fills the fields.
+                While reader.Read()
+                    Try
+                        ' A DBNull or non-convertible column throws here; the message is shown and
+                        ' the handler returns.
+                        coddepartamenton.Text = reader("ID")
+                        descdepartamenton.Text = reader("descripcion")
+                        C_INSTM.Text = reader("Cod_Inst")
+                        K_MIFM.Text = reader("Key_mifare")
+                        ' Saving is enabled only once a row has actually been read.
+                        guardep.Enabled = True
+                    Catch myerror As Exception
+                        MessageBox.Show(myerror.Message)
+                        Return
+                    End Try
+
+                End While
+            Catch myerror As Exception
+            End Try
+            form1.DBCon.Close()
+        End If
+    End Sub
+
+    Private Sub DataGrid2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellContentClick
+        If e.RowIndex >= 0 Then
+            Dim row As DataGridViewRow
+            row = Me.DataGrid2.Rows(e.RowIndex)
+            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim Abierto As Boolean = True
+            If Not form1.DBCon Is Nothing Then
+                form1.DBCon.Close()
+            End If
+
+            form1.DBCon.Open()
+            Try
+                C_INSTM.Text = "0000"
+                K_MIFM.Text = "FFFFFFFFFFFF"
+
+
+            Catch myerror As MySql.Data.MySqlClient.MySqlException
+                MsgBox(myerror.Message.ToString)
+                Abierto = False
+            End Try
+            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+
+
+            Grabar.Connection = form1.DBCon
+
+            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+
+            Grabar.CommandType = CommandType.Text
+            Dim reader As IDataReader
+
+            Try
+                reader = Grabar.ExecuteReader()
+                While reader.Read()
+                    Try
+                        coddepartamenton.Text = reader("ID")
+                        descdepartamenton.Text = reader("descripcion")
+                        C_INSTM.Text = reader("Cod_Inst")
+                        K_MIFM.Text = reader("Key_mifare")
+                        guardep.Enabled = True
+                    Catch myerror As Exception
+                        MessageBox.Show(myerror.Message)
+                        Return
+                    End Try
+
+                End While
+            Catch myerror As Exception
+            End Try
+            form1.DBCon.Close()
+        End If
+    End Sub
+
+    Private Sub DataGrid2_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellContentDoubleClick
+        If e.RowIndex >= 0 Then
+            Dim row As DataGridViewRow
+            row = Me.DataGrid2.Rows(e.RowIndex)
+            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim Abierto As Boolean = True
+            If Not form1.DBCon Is Nothing Then
+                form1.DBCon.Close()
+            End If
+
+            form1.DBCon.Open()
+            Try
+
+                C_INSTM.Text = "0000"
+                K_MIFM.Text = "FFFFFFFFFFFF"
+
+
+            Catch myerror As MySql.Data.MySqlClient.MySqlException
+                MsgBox(myerror.Message.ToString)
+                Abierto = False
+            End Try
+            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+
+
+            Grabar.Connection = form1.DBCon
+
+            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+
+            Grabar.CommandType = CommandType.Text
+            Dim reader As IDataReader
+
+            Try
+                reader = Grabar.ExecuteReader()
+                While reader.Read()
+                    Try
+                        coddepartamenton.Text = reader("ID")
+                        descdepartamenton.Text = reader("descripcion")
+                        C_INSTM.Text = reader("Cod_Inst")
+                        K_MIFM.Text = reader("Key_mifare")
+                        guardep.Enabled = True
+                    Catch myerror As Exception
+                        MessageBox.Show(myerror.Message)
+                        Return
+                    End Try
+
+                End While
+            Catch myerror As Exception
+            End Try
+            form1.DBCon.Close()
+        End If
+    End Sub
+
+
+    Private Sub guardep_Click(sender As Object, e As EventArgs) Handles guardep.Click
+        ' An empty description blocks the save.
+        If descdepartamenton.Text = "" Then
+            MsgBox("Introduzca Descripcion del Local, por favor")
+        Else
+            form1.guardarlocal()
+        End If
+    End Sub
+
+    Private Sub locales_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+    End Sub
+
+    Private Sub DataGrid2_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellDoubleClick
+        If e.RowIndex >= 0 Then
+            Dim row As DataGridViewRow
+            row = Me.DataGrid2.Rows(e.RowIndex)
+            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim Abierto As Boolean = True
+            If Not form1.DBCon Is Nothing Then
+                form1.DBCon.Close()
+            End If
+
+            form1.DBCon.Open()
+            Try
+
+                C_INSTM.Text = "0000"
+                K_MIFM.Text = "FFFFFFFFFFFF"
+
+
+            Catch myerror As MySql.Data.MySqlClient.MySqlException
+                MsgBox(myerror.Message.ToString)
+                Abierto = False
+            End Try
+            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+
+
+            Grabar.Connection = form1.DBCon
+
+            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+
+            Grabar.CommandType = CommandType.Text
+            Dim reader As IDataReader
+
+            Try
+                reader = Grabar.ExecuteReader()
+                While reader.Read()
+                    Try
+                        coddepartamenton.Text = reader("ID")
+                        descdepartamenton.Text = reader("descripcion")
+                        C_INSTM.Text = reader("Cod_Inst")
+                        K_MIFM.Text = reader("Key_mifare")
+                        guardep.Enabled = True
+                    Catch myerror As Exception
+                        MessageBox.Show(myerror.Message)
+                        Return
+                    End Try
+
+                End While
+            Catch myerror As Exception
+            End Try
+            form1.DBCon.Close()
+        End If
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Hide keeps the form instance and its field values, so it can be shown again without
+        ' rebuilding it.
+        Hide()
+
+
+    End Sub
+
+    Private Sub coddepartamento_TextChanged(sender As Object, e As EventArgs) Handles cod.TextChanged
+
+    End Sub
+
+    Private Sub descdepartamento_TextChanged(sender As Object, e As EventArgs) Handles descdepartamento.TextChanged
+
+    End Sub
+
+    Private Sub coddepartamenton_TextChanged(sender As Object, e As EventArgs) Handles coddepartamenton.TextChanged
+
+    End Sub
+
+    Private Sub descdepartamenton_TextChanged(sender As Object, e As EventArgs) Handles descdepartamenton.TextChanged
+
+    End Sub
+
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+
+    End Sub
+
+    Private Sub Label2_Click(sender As Object, e As EventArgs) Handles Label2.Click
+
+    End Sub
+
+    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
+
+    End Sub
+
+    Private Sub Label3_Click(sender As Object, e As EventArgs) Handles Label3.Click
+
+    End Sub
+End Class
