@@ -199,6 +199,7 @@ Partial Class Inicio
         '
         'Timer1
         '
+        Me.Timer1.Enabled = True
         '
         'Inicio
         '

@@ -16,6 +16,12 @@ Public Class Inicio
             ' Every Value set in Timer1_Tick must stay within 0 to Maximum, or ProgressBar throws.
             .Maximum = 100
         End With
+        version.Text = My.Application.Info.Version.ToString
+        If My.Settings.registrado = "1" Then
+            REGISTRADOA.Text = My.Settings.empresa
+            nserie.Text = My.Settings.n_serie
+            nmaquina.Text = My.Settings.maquina
+        End If
     End Sub
 
     Private Sub Label8_Click(sender As System.Object, e As System.EventArgs) Handles Label8.Click

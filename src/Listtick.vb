@@ -92,8 +92,6 @@ Public Class Listtick
         Dim numerotr As Integer
         Dim saldoact, saldoploc, margenp, saldop, totrecargado, comisionp As Double
         Dim total As String = DataGrid4.RowCount
-        ' On an empty grid the labels keep the figures of the previous search.
-        If total = 0 Then Exit Sub
         For i As Integer = 0 To total - 1
             Dim idtick As Object = DataGrid4.Rows(i).Cells.Item(0).Value
             Dim puede As Boolean = True
@@ -185,9 +183,7 @@ Public Class Listtick
         If respuesta = 6 Then
             marcar_como_facturadas()
             ' The grid and totals are reloaded so they reflect the new invoiced state.
-            form1.showgrid4(ComboBox1.SelectedIndex, usuarioslistados.SelectedIndex, vendedor.SelectedIndex, CheckBox1.CheckState)
-            Button2.Enabled = True
-            sacar_totales()
+            realizar_busqueda()
         Else
             Exit Sub
         End If

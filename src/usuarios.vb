@@ -19,7 +19,7 @@ Public Class usuarios
         alta_usu.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click, Añadir.Click
         alta_usu.ncod.Text = form1.ultusu()
         alta_usu.ShowDialog()
     End Sub
@@ -122,7 +122,7 @@ Public Class usuarios
         list_usu.ShowDialog()
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click, Modificar.Click
         If a_modificar = "" Then
             MsgBox("Seleccione Staff a Modificar")
             Exit Sub
@@ -169,7 +169,7 @@ Public Class usuarios
 
     End Sub
 
-    Private Sub EliminarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EliminarToolStripMenuItem.Click
+    Private Sub EliminarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EliminarToolStripMenuItem.Click, Eliminar.Click
         If a_modificar = "" Then
             MsgBox("Seleccione Usuario a Eliminar")
             Exit Sub
@@ -178,7 +178,7 @@ Public Class usuarios
         If MessageBox.Show("¿Desea eliminar al usuario " + desc_a_modificar + " con ID " + a_modificar + " ?", "NorteGuard - Eliminacion de Usuario", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
             If form1.DBCon Is Nothing = False Then form1.DBCon.Close()
             form1.DBCon.Open()
-            Dim queryString As String = "DELETE FROM usuario WHERE id = @id;"
+            Dim queryString As String = "DELETE FROM usuarios WHERE id = @id;"
             Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand()
             myCommand.CommandText = queryString
             myCommand.CommandType = CommandType.Text
@@ -193,6 +193,10 @@ Public Class usuarios
         Else
 
         End If
+    End Sub
+
+    Private Sub ExportarAExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportarAExcelToolStripMenuItem.Click, ExportarmeAExcelToolStripMenuItem.Click
+        form1.Exportar(DataGrid4)
     End Sub
 
 End Class

@@ -1,0 +1,37 @@
+-- CALRAZO-Ges database: the tables and columns that the program's SQL uses.
+-- Top-ups (recargas_calrazo13m) are written by the terminals, not by this program.
+CREATE TABLE IF NOT EXISTS locales (
+  ID INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL,
+  Cod_Inst VARCHAR(4) NOT NULL DEFAULT '0000',
+  Key_mifare VARCHAR(12) NOT NULL DEFAULT 'FFFFFFFFFFFF'
+);
+CREATE TABLE IF NOT EXISTS tpv (
+  ID INT AUTO_INCREMENT PRIMARY KEY,
+  N_Local INT NOT NULL,
+  descripcion VARCHAR(100) NOT NULL
+);
+CREATE TABLE IF NOT EXISTS usuarios (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario VARCHAR(50) NOT NULL,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS recargas_calrazo13m (
+  ID INT AUTO_INCREMENT PRIMARY KEY,
+  fecha DATETIME NOT NULL,
+  N_Local INT NOT NULL,
+  N_TPV INT NOT NULL,
+  usuario VARCHAR(50) NOT NULL,
+  saldo_Recargado DECIMAL(10,2) NOT NULL DEFAULT 0,
+  facturado CHAR(1) NOT NULL DEFAULT '0'
+);
+CREATE TABLE IF NOT EXISTS notificaciones (
+  ID INT AUTO_INCREMENT PRIMARY KEY,
+  fecha DATETIME NOT NULL,
+  texto VARCHAR(255) NOT NULL,
+  tipo CHAR(1) NOT NULL DEFAULT '0'
+);
+CREATE TABLE IF NOT EXISTS configuracion (
+  nombre VARCHAR(50) PRIMARY KEY,
+  valor VARCHAR(255)
+);
