@@ -50,7 +50,6 @@ Public Class LicenciaTest
                      Arrancar()
                      Terminar()
                      Ajustes.f_prueba = Now.Date.AddDays(-31)
-                     Mensajes.Clear()
                      Dim pruebaActiva As Boolean = True
                      Cuando(Function() Formas.reg_online.Visible, Sub()
                                                                      pruebaActiva = Formas.reg_online.Button3.Enabled

@@ -155,6 +155,7 @@ Module Pantalla
                                                   End Sub)
         Formas.Inicio.Show()
         Esperar(Function() Formas.form1.Visible AndAlso Not Formas.Inicio.Visible)
+        Mensajes.Clear()
     End Sub
 
     ''' <summary>Runs sql on the test database, as the terminals and a person's eyes do.</summary>
@@ -170,13 +171,28 @@ Module Pantalla
         Sql("TRUNCATE locales; TRUNCATE tpv; TRUNCATE usuarios; TRUNCATE recargas_calrazo13m; TRUNCATE notificaciones; TRUNCATE configuracion")
     End Sub
 
-    ''' <summary>A person's click on a grid's cell.</summary>
+    ''' <summary>A person's click on the text of a grid's cell.</summary>
     Sub ClicCelda(rejilla As DataGridView, fila As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rejilla, {New DataGridViewCellEventArgs(0, fila)})
+        For Each evento In {"OnCellClick", "OnCellContentClick"}
+            GetType(DataGridView).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rejilla, {New DataGridViewCellEventArgs(0, fila)})
+        Next
     End Sub
 
     ''' <summary>The grid's lines, each the cells of a row joined with "|", from column desde.</summary>
     Function Filas(rejilla As DataGridView, Optional desde As Integer = 1) As List(Of String)
         Return rejilla.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Skip(desde).Select(Function(c) c.Value))).ToList()
+    End Function
+
+    ''' <summary>The lines of the sheet that the Excel stand-in writes, by the path it prints.</summary>
+    Function Exportado(exportar As Action) As String()
+        Dim salida As New IO.StringWriter
+        Dim anterior As IO.TextWriter = Console.Out
+        Console.SetOut(salida)
+        Try
+            exportar()
+        Finally
+            Console.SetOut(anterior)
+        End Try
+        Return IO.File.ReadAllLines(salida.ToString.Trim)
     End Function
 End Module
