@@ -1,6 +1,3 @@
-Option Strict On
-Option Explicit On
-
 Namespace My.Resources
 
     'This class was generated in the style of the StronglyTypedResourceBuilder from Resources.resx.
