@@ -12,7 +12,7 @@ Public Class Actualizacion
         Label7.Visible = True
         Application.DoEvents()
         Me.Refresh()
-        Descargar_Archivo("http://updates.example/files/actualizaciones/velveza/setup.msi", "c:\infokrdges\actualizaciones\setup.msi")
+        Descargar_Archivo("https://updates.example/files/actualizaciones/velveza/setup.msi", "c:\infokrdges\actualizaciones\setup.msi")
     End Sub
 
     Function Descargar_Archivo(ByVal Url As String, ByVal Path_Destino As String) As Boolean
@@ -27,6 +27,10 @@ Public Class Actualizacion
         My.Computer.Network.DownloadFile(Url, Path_Destino, "", "", True, 500, True)
 
         PictureBox1.Visible = False
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description)
+            Exit Function
+        End If
         form1.Hide()
         Me.Hide()
         Application.DoEvents()

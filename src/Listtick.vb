@@ -100,12 +100,13 @@ Public Class Listtick
             If Not form1.DBCon Is Nothing Then
                 form1.DBCon.Close()
             End If
-            form1.DBCon.Open()
             Try
+                form1.DBCon.Open()
             Catch myerror As MySqlException
                 MsgBox(myerror.Message.ToString)
                 puede = False
             End Try
+            If Not puede Then Exit Sub
             Dim comand As New MySqlCommand
             comand.Connection = form1.DBCon
             comand.CommandText = "SELECT * FROM `recargas_calrazo13m` WHERE `ID`=@id;"
@@ -142,12 +143,13 @@ Public Class Listtick
             If Not form1.DBCon Is Nothing Then
                 form1.DBCon.Close()
             End If
-            form1.DBCon.Open()
             Try
+                form1.DBCon.Open()
             Catch myerror As MySqlException
                 MsgBox(myerror.Message.ToString)
                 puede = False
             End Try
+            If Not puede Then Exit Sub
             Dim command As MySqlCommand
             Dim sql As String
             sql = "update recargas_calrazo13m set facturado = '1' Where ID = @id"

@@ -192,7 +192,11 @@ Public Class form1
     End Sub
 
     Public Sub gestion_de_error(ByVal mensaje As String)
-        insertar_notificacion(mensaje, "1")
+        ' With the server out of reach the error is only shown, as it can't be recorded.
+        Try
+            insertar_notificacion(mensaje, "1")
+        Catch ex As MySqlException
+        End Try
     End Sub
 
     Public Sub show_notificaciones()

@@ -37,8 +37,8 @@ Public Class locales
                 form1.DBCon.Close()
             End If
 
-            form1.DBCon.Open()
             Try
+                form1.DBCon.Open()
 
                 ' These defaults stay if no row matches the ID.
                 C_INSTM.Text = "0000"
@@ -49,6 +49,7 @@ Public Class locales
                 MsgBox(myerror.Message.ToString)
                 Abierto = False
             End Try
+            If Not Abierto Then Exit Sub
             Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
 
 
@@ -77,11 +78,13 @@ Public Class locales
                         guardep.Enabled = True
                     Catch myerror As Exception
                         MessageBox.Show(myerror.Message)
+                        form1.DBCon.Close()
                         Return
                     End Try
 
                 End While
             Catch myerror As Exception
+                MessageBox.Show(myerror.Message)
             End Try
             form1.DBCon.Close()
         End If
@@ -97,8 +100,8 @@ Public Class locales
                 form1.DBCon.Close()
             End If
 
-            form1.DBCon.Open()
             Try
+                form1.DBCon.Open()
                 C_INSTM.Text = "0000"
                 K_MIFM.Text = "FFFFFFFFFFFF"
 
@@ -107,6 +110,7 @@ Public Class locales
                 MsgBox(myerror.Message.ToString)
                 Abierto = False
             End Try
+            If Not Abierto Then Exit Sub
             Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
 
 
@@ -129,11 +133,13 @@ Public Class locales
                         guardep.Enabled = True
                     Catch myerror As Exception
                         MessageBox.Show(myerror.Message)
+                        form1.DBCon.Close()
                         Return
                     End Try
 
                 End While
             Catch myerror As Exception
+                MessageBox.Show(myerror.Message)
             End Try
             form1.DBCon.Close()
         End If
@@ -149,8 +155,8 @@ Public Class locales
                 form1.DBCon.Close()
             End If
 
-            form1.DBCon.Open()
             Try
+                form1.DBCon.Open()
 
                 C_INSTM.Text = "0000"
                 K_MIFM.Text = "FFFFFFFFFFFF"
@@ -160,6 +166,7 @@ Public Class locales
                 MsgBox(myerror.Message.ToString)
                 Abierto = False
             End Try
+            If Not Abierto Then Exit Sub
             Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
 
 
@@ -182,11 +189,13 @@ Public Class locales
                         guardep.Enabled = True
                     Catch myerror As Exception
                         MessageBox.Show(myerror.Message)
+                        form1.DBCon.Close()
                         Return
                     End Try
 
                 End While
             Catch myerror As Exception
+                MessageBox.Show(myerror.Message)
             End Try
             form1.DBCon.Close()
         End If
@@ -216,8 +225,8 @@ Public Class locales
                 form1.DBCon.Close()
             End If
 
-            form1.DBCon.Open()
             Try
+                form1.DBCon.Open()
 
                 C_INSTM.Text = "0000"
                 K_MIFM.Text = "FFFFFFFFFFFF"
@@ -227,6 +236,7 @@ Public Class locales
                 MsgBox(myerror.Message.ToString)
                 Abierto = False
             End Try
+            If Not Abierto Then Exit Sub
             Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
 
 
@@ -249,11 +259,13 @@ Public Class locales
                         guardep.Enabled = True
                     Catch myerror As Exception
                         MessageBox.Show(myerror.Message)
+                        form1.DBCon.Close()
                         Return
                     End Try
 
                 End While
             Catch myerror As Exception
+                MessageBox.Show(myerror.Message)
             End Try
             form1.DBCon.Close()
         End If

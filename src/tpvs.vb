@@ -49,15 +49,15 @@ Public Class tpvs
             ' Closing first means Open is not called on a connection that is already open.
             form1.DBCon.Close()
         End If
-        form1.DBCon.Open()
 
         Try
-
+            form1.DBCon.Open()
         Catch myerror As MySqlException
             MsgBox(myerror.Message.ToString)
             form1.gestion_de_error(myerror.Message.ToString)
             working = False
         End Try
+        If Not working Then Exit Sub
         Dim command As New MySqlCommand
         command.Connection = form1.DBCon
         command.CommandText = "SELECT * FROM `tpv` WHERE `ID`=@id;"
@@ -80,10 +80,13 @@ Public Class tpvs
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     form1.gestion_de_error(ex.Message.ToString)
+                    form1.DBCon.Close()
                     Return
                 End Try
             End While
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            form1.gestion_de_error(ex.Message.ToString)
         End Try
         form1.DBCon.Close()
     End Sub
@@ -100,15 +103,15 @@ Public Class tpvs
         If form1.DBCon IsNot Nothing Then
             form1.DBCon.Close()
         End If
-        form1.DBCon.Open()
 
         Try
-
+            form1.DBCon.Open()
         Catch myerror As MySqlException
             MsgBox(myerror.Message.ToString)
             form1.gestion_de_error(myerror.Message.ToString)
             working = False
         End Try
+        If Not working Then Exit Sub
         Dim command As New MySqlCommand
         command.Connection = form1.DBCon
         command.CommandText = "SELECT * FROM `tpv` WHERE `ID`=@id;"
@@ -126,10 +129,13 @@ Public Class tpvs
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     form1.gestion_de_error(ex.Message.ToString)
+                    form1.DBCon.Close()
                     Return
                 End Try
             End While
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            form1.gestion_de_error(ex.Message.ToString)
         End Try
         form1.DBCon.Close()
     End Sub
@@ -172,15 +178,15 @@ Public Class tpvs
         If form1.DBCon IsNot Nothing Then
             form1.DBCon.Close()
         End If
-        form1.DBCon.Open()
 
         Try
-
+            form1.DBCon.Open()
         Catch myerror As MySqlException
             MsgBox(myerror.Message.ToString)
             form1.gestion_de_error(myerror.Message.ToString)
             working = False
         End Try
+        If Not working Then Exit Sub
         Dim command As New MySqlCommand
         command.Connection = form1.DBCon
         command.CommandText = "SELECT * FROM `tpv` WHERE `ID`=@id;"
@@ -198,10 +204,13 @@ Public Class tpvs
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
                     form1.gestion_de_error(ex.Message.ToString)
+                    form1.DBCon.Close()
                     Return
                 End Try
             End While
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            form1.gestion_de_error(ex.Message.ToString)
         End Try
         form1.DBCon.Close()
     End Sub

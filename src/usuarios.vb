@@ -53,7 +53,7 @@ Public Class usuarios
         Dim idp As Object
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         ' A row whose first cell is empty leaves the previous selection in place.
-        If idp.ToString = "" Then Return
+        If idp Is Nothing OrElse idp.ToString = "" Then Return
         Dim idd As Object
         idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         ' Str gives a non-negative number a leading space for the sign, so Trim is needed. For
@@ -70,7 +70,7 @@ Public Class usuarios
         If e.RowIndex < 0 Then Return
         Dim idp As Object
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        If idp.ToString = "" Then Return
+        If idp Is Nothing OrElse idp.ToString = "" Then Return
         Dim idd As Object
         idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         a_modificar = Str(idd)
@@ -85,7 +85,7 @@ Public Class usuarios
         If e.RowIndex < 0 Then Return
         Dim idp As Object
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        If idp.ToString = "" Then Return
+        If idp Is Nothing OrElse idp.ToString = "" Then Return
         Dim idd As Object
         idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         a_modificar = Str(idd)
@@ -100,7 +100,7 @@ Public Class usuarios
         If e.RowIndex < 0 Then Return
         Dim idp As Object
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        If idp.ToString = "" Then Return
+        If idp Is Nothing OrElse idp.ToString = "" Then Return
         Dim idd As Object
         idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         a_modificar = Str(idd)
@@ -146,18 +146,26 @@ Public Class usuarios
             ' The connection is shared through form1. Closing it first keeps Open below from
             ' running on a connection that is already open.
             If form1.DBCon Is Nothing = False Then form1.DBCon.Close()
-            form1.DBCon.Open()
-            Dim queryString As String = "DELETE FROM usuarios WHERE id = @id;"
-            Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand()
-            myCommand.CommandText = queryString
-            myCommand.CommandType = CommandType.Text
-            ' The id goes in as a parameter rather than being spliced into the SQL text.
-            myCommand.Parameters.AddWithValue("@id", a_modificar)
-            myCommand.Connection = form1.DBCon
-            myCommand.ExecuteNonQuery()
-            form1.DBCon.Close()
-            ' This only runs if ExecuteNonQuery did not throw, so a failed delete is never logged.
+            Try
+                form1.DBCon.Open()
+                Dim queryString As String = "DELETE FROM usuarios WHERE id = @id;"
+                Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand()
+                myCommand.CommandText = queryString
+                myCommand.CommandType = CommandType.Text
+                ' The id goes in as a parameter rather than being spliced into the SQL text.
+                myCommand.Parameters.AddWithValue("@id", a_modificar)
+                myCommand.Connection = form1.DBCon
+                myCommand.ExecuteNonQuery()
+            Catch myerror As MySqlException
+                MsgBox(myerror.Message.ToString)
+                form1.gestion_de_error(myerror.Message.ToString)
+                Exit Sub
+            Finally
+                form1.DBCon.Close()
+            End Try
+            ' This only runs if the delete did not throw, so a failed delete is never logged as done.
             form1.insertar_notificacion("Eliminado usuario : " + desc_a_modificar + " con ID " + a_modificar, "0")
+            a_modificar = ""
 
             MsgBox("Datos Eliminado")
             ' The grid is reloaded with the current search text, so the operator's filter stays in
@@ -177,16 +185,24 @@ Public Class usuarios
 
         If MessageBox.Show("¿Desea eliminar al usuario " + desc_a_modificar + " con ID " + a_modificar + " ?", "NorteGuard - Eliminacion de Usuario", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
             If form1.DBCon Is Nothing = False Then form1.DBCon.Close()
-            form1.DBCon.Open()
-            Dim queryString As String = "DELETE FROM usuarios WHERE id = @id;"
-            Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand()
-            myCommand.CommandText = queryString
-            myCommand.CommandType = CommandType.Text
-            myCommand.Parameters.AddWithValue("@id", a_modificar)
-            myCommand.Connection = form1.DBCon
-            myCommand.ExecuteNonQuery()
-            form1.DBCon.Close()
+            Try
+                form1.DBCon.Open()
+                Dim queryString As String = "DELETE FROM usuarios WHERE id = @id;"
+                Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand()
+                myCommand.CommandText = queryString
+                myCommand.CommandType = CommandType.Text
+                myCommand.Parameters.AddWithValue("@id", a_modificar)
+                myCommand.Connection = form1.DBCon
+                myCommand.ExecuteNonQuery()
+            Catch myerror As MySqlException
+                MsgBox(myerror.Message.ToString)
+                form1.gestion_de_error(myerror.Message.ToString)
+                Exit Sub
+            Finally
+                form1.DBCon.Close()
+            End Try
             form1.insertar_notificacion("Eliminado usuario : " + desc_a_modificar + " con ID " + a_modificar, "0")
+            a_modificar = ""
 
             MsgBox("Datos Eliminado")
             form1.showgridbus_vend(que.Text)

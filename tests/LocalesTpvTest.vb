@@ -26,6 +26,12 @@ Public Class LocalesTpvTest
                      pantalla.guardep.PerformClick()
                      Assert.Equal({"Centro|1234|FFFFFFFFFFFF", "Norte 2|1234|A1B2C3D4E5F6"}, Filas(pantalla.DataGrid2))
                      Assert.Equal(Enumerable.Repeat("Introduzca Descripcion del Local, por favor", 2), Mensajes)
+
+                     SinServidor(Sub()
+                                     ClicCelda(pantalla.DataGrid2, 0)
+                                     ClicCelda(pantalla.DataGrid2, 0, True)
+                                 End Sub)
+                     Assert.Equal(Enumerable.Repeat(SinConexion, 4), Mensajes)
                  End Sub)
     End Sub
 
@@ -62,6 +68,12 @@ Public Class LocalesTpvTest
                      Assert.Empty(Filas(pantalla.DataGrid3))
                      pantalla.depsec.SelectedIndex = 0
                      Assert.Equal({"2|Caja 1 movida", "2|Caja 2"}, Filas(pantalla.DataGrid3))
+
+                     SinServidor(Sub()
+                                     ClicCelda(pantalla.DataGrid3, 0)
+                                     ClicCelda(pantalla.DataGrid3, 0, True)
+                                 End Sub)
+                     Assert.Equal(Enumerable.Repeat(SinConexion, 3), Mensajes)
                  End Sub)
     End Sub
 End Class

@@ -171,11 +171,25 @@ Module Pantalla
         Sql("TRUNCATE locales; TRUNCATE tpv; TRUNCATE usuarios; TRUNCATE recargas_calrazo13m; TRUNCATE notificaciones; TRUNCATE configuracion")
     End Sub
 
-    ''' <summary>A person's click on the text of a grid's cell.</summary>
-    Sub ClicCelda(rejilla As DataGridView, fila As Integer)
-        For Each evento In {"OnCellClick", "OnCellContentClick"}
+    ''' <summary>A person's click, or double click, on the text of a grid's cell.</summary>
+    Sub ClicCelda(rejilla As DataGridView, fila As Integer, Optional doble As Boolean = False)
+        For Each evento In If(doble, {"OnCellDoubleClick", "OnCellContentDoubleClick"}, {"OnCellClick", "OnCellContentClick"})
             GetType(DataGridView).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(rejilla, {New DataGridViewCellEventArgs(0, fila)})
         Next
+    End Sub
+
+    Public Const SinConexion As String = "Unable to connect to any of the specified MySQL hosts."
+
+    ''' <summary>Runs pasos with the database server out of the main window's reach, their messages alone.</summary>
+    Sub SinServidor(pasos As Action)
+        Dim conexion As MySqlConnection = Formas.form1.DBCon
+        Formas.form1.DBCon = New MySqlConnection("server=127.0.0.1;port=1")
+        Mensajes.Clear()
+        Try
+            pasos()
+        Finally
+            Formas.form1.DBCon = conexion
+        End Try
     End Sub
 
     ''' <summary>The grid's lines, each the cells of a row joined with "|", from column desde.</summary>
