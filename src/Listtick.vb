@@ -17,8 +17,7 @@ Public Class Listtick
         For i = 1 To longitud
             caracter = Mid(vendedor.SelectedItem.ToString, i, 1)
             If caracter = " " Then
-                Dim nuevah As Integer = i - 1
-                usuario = Mid(vendedor.SelectedItem.ToString, 1, nuevah)
+                usuario = Mid(vendedor.SelectedItem.ToString, 1, i - 1)
                 Exit For
             End If
         Next
@@ -90,8 +89,8 @@ Public Class Listtick
     ''' </summary>
     Private Sub sacar_totales()
         Dim numerotr As Integer
-        Dim saldoact, saldoploc, margenp, saldop, totrecargado, comisionp As Double
-        Dim total As String = DataGrid4.RowCount
+        Dim totrecargado As Double
+        Dim total As Integer = DataGrid4.RowCount
         For i As Integer = 0 To total - 1
             Dim idtick As Object = DataGrid4.Rows(i).Cells.Item(0).Value
             Dim puede As Boolean = True
@@ -103,17 +102,17 @@ Public Class Listtick
             Try
                 form1.DBCon.Open()
             Catch myerror As MySqlException
-                MsgBox(myerror.Message.ToString)
+                MsgBox(myerror.Message)
                 puede = False
             End Try
             If Not puede Then Exit Sub
-            Dim comand As New MySqlCommand
-            comand.Connection = form1.DBCon
-            comand.CommandText = "SELECT * FROM `recargas_calrazo13m` WHERE `ID`=@id;"
-            comand.Parameters.AddWithValue("@id", idtick)
-            comand.CommandType = CommandType.Text
+            Dim command As New MySqlCommand
+            command.Connection = form1.DBCon
+            command.CommandText = "SELECT * FROM `recargas_calrazo13m` WHERE `ID`=@id;"
+            command.Parameters.AddWithValue("@id", idtick)
+            command.CommandType = CommandType.Text
             Dim respuesta As IDataReader
-            respuesta = comand.ExecuteReader
+            respuesta = command.ExecuteReader
             While respuesta.Read()
                 ' Only IDs still found in the table are counted.
                 numerotr = numerotr + 1
@@ -146,7 +145,7 @@ Public Class Listtick
             Try
                 form1.DBCon.Open()
             Catch myerror As MySqlException
-                MsgBox(myerror.Message.ToString)
+                MsgBox(myerror.Message)
                 puede = False
             End Try
             If Not puede Then Exit Sub
@@ -180,9 +179,8 @@ Public Class Listtick
     End Sub
 
     Private Sub Button4_Click(sender As System.Object, e As System.EventArgs) Handles Button4.Click
-        Dim respuesta As Integer = MsgBox("¿Esta seguro de que desea marcar todas las recargas de la lista como Facturado?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
-        ' 6 is the Yes result of MsgBox.
-        If respuesta = 6 Then
+        Dim respuesta As MsgBoxResult = MsgBox("¿Esta seguro de que desea marcar todas las recargas de la lista como Facturado?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical)
+        If respuesta = MsgBoxResult.Yes Then
             marcar_como_facturadas()
             ' The grid and totals are reloaded so they reflect the new invoiced state.
             realizar_busqueda()
