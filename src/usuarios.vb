@@ -54,15 +54,11 @@ Public Class usuarios
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         ' A row whose first cell is empty leaves the previous selection in place.
         If idp Is Nothing OrElse idp.ToString = "" Then Return
-        Dim idd As Object
-        idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         ' Str gives a non-negative number a leading space for the sign, so Trim is needed. For
         ' example, Str(42) gives " 42", which becomes "42".
-        a_modificar = Str(idd)
+        a_modificar = Str(idp)
         a_modificar = a_modificar.Trim
-        Dim codart As Object
-        codart = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
-        desc_a_modificar = codart
+        desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
         desc_a_modificar = desc_a_modificar.Trim
     End Sub
 
@@ -71,13 +67,9 @@ Public Class usuarios
         Dim idp As Object
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         If idp Is Nothing OrElse idp.ToString = "" Then Return
-        Dim idd As Object
-        idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        a_modificar = Str(idd)
+        a_modificar = Str(idp)
         a_modificar = a_modificar.Trim
-        Dim codart As Object
-        codart = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
-        desc_a_modificar = codart
+        desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
         desc_a_modificar = desc_a_modificar.Trim
     End Sub
 
@@ -86,13 +78,9 @@ Public Class usuarios
         Dim idp As Object
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         If idp Is Nothing OrElse idp.ToString = "" Then Return
-        Dim idd As Object
-        idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        a_modificar = Str(idd)
+        a_modificar = Str(idp)
         a_modificar = a_modificar.Trim
-        Dim codart As Object
-        codart = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
-        desc_a_modificar = codart
+        desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
         desc_a_modificar = desc_a_modificar.Trim
     End Sub
 
@@ -101,13 +89,9 @@ Public Class usuarios
         Dim idp As Object
         idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
         If idp Is Nothing OrElse idp.ToString = "" Then Return
-        Dim idd As Object
-        idd = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        a_modificar = Str(idd)
+        a_modificar = Str(idp)
         a_modificar = a_modificar.Trim
-        Dim codart As Object
-        codart = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
-        desc_a_modificar = codart
+        desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
         desc_a_modificar = desc_a_modificar.Trim
     End Sub
 
@@ -157,8 +141,8 @@ Public Class usuarios
                 myCommand.Connection = form1.DBCon
                 myCommand.ExecuteNonQuery()
             Catch myerror As MySqlException
-                MsgBox(myerror.Message.ToString)
-                form1.gestion_de_error(myerror.Message.ToString)
+                MsgBox(myerror.Message)
+                form1.gestion_de_error(myerror.Message)
                 Exit Sub
             Finally
                 form1.DBCon.Close()
@@ -195,8 +179,8 @@ Public Class usuarios
                 myCommand.Connection = form1.DBCon
                 myCommand.ExecuteNonQuery()
             Catch myerror As MySqlException
-                MsgBox(myerror.Message.ToString)
-                form1.gestion_de_error(myerror.Message.ToString)
+                MsgBox(myerror.Message)
+                form1.gestion_de_error(myerror.Message)
                 Exit Sub
             Finally
                 form1.DBCon.Close()
