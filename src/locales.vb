@@ -30,7 +30,7 @@ Public Class locales
             Dim row As DataGridViewRow
             row = Me.DataGrid2.Rows(e.RowIndex)
             ' The first column is used as the row's ID.
-            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim id_local As Object = row.Cells(0).Value
             Dim Abierto As Boolean = True
             If Not form1.DBCon Is Nothing Then
                 ' Open throws if the connection is already open, so it is closed first.
@@ -46,25 +46,25 @@ Public Class locales
 
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
-                MsgBox(myerror.Message.ToString)
+                MsgBox(myerror.Message)
                 Abierto = False
             End Try
             If Not Abierto Then Exit Sub
-            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+            Dim consulta As New MySql.Data.MySqlClient.MySqlCommand
 
 
-            Grabar.Connection = form1.DBCon
+            consulta.Connection = form1.DBCon
 
-            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            consulta.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
             ' Str puts a leading space before non-negative numbers; for example, Str(7) gives "
             ' 7".
-            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+            consulta.Parameters.AddWithValue("@id", Str(id_local))
 
-            Grabar.CommandType = CommandType.Text
+            consulta.CommandType = CommandType.Text
             Dim reader As IDataReader
 
             Try
-                reader = Grabar.ExecuteReader()
+                reader = consulta.ExecuteReader()
                 ' If several rows match, the last one read fills the fields.
                 While reader.Read()
                     Try
@@ -94,7 +94,7 @@ Public Class locales
         If e.RowIndex >= 0 Then
             Dim row As DataGridViewRow
             row = Me.DataGrid2.Rows(e.RowIndex)
-            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim id_local As Object = row.Cells(0).Value
             Dim Abierto As Boolean = True
             If Not form1.DBCon Is Nothing Then
                 form1.DBCon.Close()
@@ -107,23 +107,23 @@ Public Class locales
 
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
-                MsgBox(myerror.Message.ToString)
+                MsgBox(myerror.Message)
                 Abierto = False
             End Try
             If Not Abierto Then Exit Sub
-            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+            Dim consulta As New MySql.Data.MySqlClient.MySqlCommand
 
 
-            Grabar.Connection = form1.DBCon
+            consulta.Connection = form1.DBCon
 
-            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
-            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+            consulta.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            consulta.Parameters.AddWithValue("@id", Str(id_local))
 
-            Grabar.CommandType = CommandType.Text
+            consulta.CommandType = CommandType.Text
             Dim reader As IDataReader
 
             Try
-                reader = Grabar.ExecuteReader()
+                reader = consulta.ExecuteReader()
                 While reader.Read()
                     Try
                         coddepartamenton.Text = reader("ID")
@@ -149,7 +149,7 @@ Public Class locales
         If e.RowIndex >= 0 Then
             Dim row As DataGridViewRow
             row = Me.DataGrid2.Rows(e.RowIndex)
-            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim id_local As Object = row.Cells(0).Value
             Dim Abierto As Boolean = True
             If Not form1.DBCon Is Nothing Then
                 form1.DBCon.Close()
@@ -163,23 +163,23 @@ Public Class locales
 
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
-                MsgBox(myerror.Message.ToString)
+                MsgBox(myerror.Message)
                 Abierto = False
             End Try
             If Not Abierto Then Exit Sub
-            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+            Dim consulta As New MySql.Data.MySqlClient.MySqlCommand
 
 
-            Grabar.Connection = form1.DBCon
+            consulta.Connection = form1.DBCon
 
-            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
-            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+            consulta.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            consulta.Parameters.AddWithValue("@id", Str(id_local))
 
-            Grabar.CommandType = CommandType.Text
+            consulta.CommandType = CommandType.Text
             Dim reader As IDataReader
 
             Try
-                reader = Grabar.ExecuteReader()
+                reader = consulta.ExecuteReader()
                 While reader.Read()
                     Try
                         coddepartamenton.Text = reader("ID")
@@ -219,7 +219,7 @@ Public Class locales
         If e.RowIndex >= 0 Then
             Dim row As DataGridViewRow
             row = Me.DataGrid2.Rows(e.RowIndex)
-            Dim nombre_valor As Object = row.Cells(0).Value
+            Dim id_local As Object = row.Cells(0).Value
             Dim Abierto As Boolean = True
             If Not form1.DBCon Is Nothing Then
                 form1.DBCon.Close()
@@ -233,23 +233,23 @@ Public Class locales
 
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
-                MsgBox(myerror.Message.ToString)
+                MsgBox(myerror.Message)
                 Abierto = False
             End Try
             If Not Abierto Then Exit Sub
-            Dim Grabar As New MySql.Data.MySqlClient.MySqlCommand
+            Dim consulta As New MySql.Data.MySqlClient.MySqlCommand
 
 
-            Grabar.Connection = form1.DBCon
+            consulta.Connection = form1.DBCon
 
-            Grabar.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
-            Grabar.Parameters.AddWithValue("@id", Str(nombre_valor))
+            consulta.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
+            consulta.Parameters.AddWithValue("@id", Str(id_local))
 
-            Grabar.CommandType = CommandType.Text
+            consulta.CommandType = CommandType.Text
             Dim reader As IDataReader
 
             Try
-                reader = Grabar.ExecuteReader()
+                reader = consulta.ExecuteReader()
                 While reader.Read()
                     Try
                         coddepartamenton.Text = reader("ID")
