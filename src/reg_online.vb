@@ -15,7 +15,6 @@ Public Class reg_online
         ' For example, "601-12Texto" shows "Texto". A success reply needs at least 6 characters,
         ' or Mid gets a negative length.
         If Mid(resulta, 1, 3) = "601" Then
-            Dim obtener_validez As String = Mid(resulta, 5, 2)
             MsgBox(Mid(resulta, 7, l - 6), MsgBoxStyle.Information, "Activacion correcta.")
             ' The settings are filled first because the insertar_Configuracion calls below read
             ' their values back from My.Settings.

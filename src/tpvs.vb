@@ -53,8 +53,8 @@ Public Class tpvs
         Try
             form1.DBCon.Open()
         Catch myerror As MySqlException
-            MsgBox(myerror.Message.ToString)
-            form1.gestion_de_error(myerror.Message.ToString)
+            MsgBox(myerror.Message)
+            form1.gestion_de_error(myerror.Message)
             working = False
         End Try
         If Not working Then Exit Sub
@@ -79,14 +79,14 @@ Public Class tpvs
                     guarsec.Enabled = True
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
-                    form1.gestion_de_error(ex.Message.ToString)
+                    form1.gestion_de_error(ex.Message)
                     form1.DBCon.Close()
                     Return
                 End Try
             End While
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            form1.gestion_de_error(ex.Message.ToString)
+            form1.gestion_de_error(ex.Message)
         End Try
         form1.DBCon.Close()
     End Sub
@@ -107,8 +107,8 @@ Public Class tpvs
         Try
             form1.DBCon.Open()
         Catch myerror As MySqlException
-            MsgBox(myerror.Message.ToString)
-            form1.gestion_de_error(myerror.Message.ToString)
+            MsgBox(myerror.Message)
+            form1.gestion_de_error(myerror.Message)
             working = False
         End Try
         If Not working Then Exit Sub
@@ -128,14 +128,14 @@ Public Class tpvs
                     guarsec.Enabled = True
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
-                    form1.gestion_de_error(ex.Message.ToString)
+                    form1.gestion_de_error(ex.Message)
                     form1.DBCon.Close()
                     Return
                 End Try
             End While
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            form1.gestion_de_error(ex.Message.ToString)
+            form1.gestion_de_error(ex.Message)
         End Try
         form1.DBCon.Close()
     End Sub
@@ -182,8 +182,8 @@ Public Class tpvs
         Try
             form1.DBCon.Open()
         Catch myerror As MySqlException
-            MsgBox(myerror.Message.ToString)
-            form1.gestion_de_error(myerror.Message.ToString)
+            MsgBox(myerror.Message)
+            form1.gestion_de_error(myerror.Message)
             working = False
         End Try
         If Not working Then Exit Sub
@@ -203,14 +203,14 @@ Public Class tpvs
                     guarsec.Enabled = True
                 Catch ex As Exception
                     MessageBox.Show(ex.Message)
-                    form1.gestion_de_error(ex.Message.ToString)
+                    form1.gestion_de_error(ex.Message)
                     form1.DBCon.Close()
                     Return
                 End Try
             End While
         Catch ex As Exception
             MessageBox.Show(ex.Message)
-            form1.gestion_de_error(ex.Message.ToString)
+            form1.gestion_de_error(ex.Message)
         End Try
         form1.DBCon.Close()
     End Sub
