@@ -15,8 +15,10 @@ Namespace My
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.VelveZa.Inicio
             ' The program ends with its main form. Mono's loop outlives it when salir closes it
-            ' from inside a dialog, so the end comes from another thread, once the windows are free.
-            AddHandler Me.MainForm.Disposed, Sub() System.Threading.ThreadPool.QueueUserWorkItem(Sub(estado) End)
+            ' from inside a dialog, so the end comes once the loop is idle again. Ended while
+            ' Application.Exit still held its list of forms, the runtime waited for ever on a
+            ' finalizer that needs that list.
+            AddHandler Me.MainForm.Disposed, Sub() AddHandler Global.System.Windows.Forms.Application.Idle, Sub() End
         End Sub
     End Class
 End Namespace
