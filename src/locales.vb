@@ -20,11 +20,10 @@ Public Class locales
     End Sub
 
     ''' <summary>
-    ''' This load is repeated in the CellClick, CellContentClick, CellDoubleClick and
-    ''' CellContentDoubleClick handlers, so a change must go into all four. Clicking a cell's
-    ''' content raises both CellClick and CellContentClick, so the row loads twice.
+    ''' Loads the row on CellClick, CellContentClick, CellDoubleClick and CellContentDoubleClick.
+    ''' Clicking a cell's content raises both CellClick and CellContentClick, so the row loads twice.
     ''' </summary>
-    Private Sub DataGrid2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellClick
+    Private Sub DataGrid2_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellClick, DataGrid2.CellContentClick, DataGrid2.CellContentDoubleClick, DataGrid2.CellDoubleClick
         ' The header row has index -1 and is skipped.
         If e.RowIndex >= 0 Then
             Dim row As DataGridViewRow
@@ -90,118 +89,6 @@ Public Class locales
         End If
     End Sub
 
-    Private Sub DataGrid2_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellContentClick
-        If e.RowIndex >= 0 Then
-            Dim row As DataGridViewRow
-            row = Me.DataGrid2.Rows(e.RowIndex)
-            Dim id_local As Object = row.Cells(0).Value
-            Dim Abierto As Boolean = True
-            If Not form1.DBCon Is Nothing Then
-                form1.DBCon.Close()
-            End If
-
-            Try
-                form1.DBCon.Open()
-                C_INSTM.Text = "0000"
-                K_MIFM.Text = "FFFFFFFFFFFF"
-
-
-            Catch myerror As MySql.Data.MySqlClient.MySqlException
-                MsgBox(myerror.Message)
-                Abierto = False
-            End Try
-            If Not Abierto Then Exit Sub
-            Dim consulta As New MySql.Data.MySqlClient.MySqlCommand
-
-
-            consulta.Connection = form1.DBCon
-
-            consulta.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
-            consulta.Parameters.AddWithValue("@id", Str(id_local))
-
-            consulta.CommandType = CommandType.Text
-            Dim reader As IDataReader
-
-            Try
-                reader = consulta.ExecuteReader()
-                While reader.Read()
-                    Try
-                        coddepartamenton.Text = reader("ID")
-                        descdepartamenton.Text = reader("descripcion")
-                        C_INSTM.Text = reader("Cod_Inst")
-                        K_MIFM.Text = reader("Key_mifare")
-                        guardep.Enabled = True
-                    Catch myerror As Exception
-                        MessageBox.Show(myerror.Message)
-                        form1.DBCon.Close()
-                        Return
-                    End Try
-
-                End While
-            Catch myerror As Exception
-                MessageBox.Show(myerror.Message)
-            End Try
-            form1.DBCon.Close()
-        End If
-    End Sub
-
-    Private Sub DataGrid2_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellContentDoubleClick
-        If e.RowIndex >= 0 Then
-            Dim row As DataGridViewRow
-            row = Me.DataGrid2.Rows(e.RowIndex)
-            Dim id_local As Object = row.Cells(0).Value
-            Dim Abierto As Boolean = True
-            If Not form1.DBCon Is Nothing Then
-                form1.DBCon.Close()
-            End If
-
-            Try
-                form1.DBCon.Open()
-
-                C_INSTM.Text = "0000"
-                K_MIFM.Text = "FFFFFFFFFFFF"
-
-
-            Catch myerror As MySql.Data.MySqlClient.MySqlException
-                MsgBox(myerror.Message)
-                Abierto = False
-            End Try
-            If Not Abierto Then Exit Sub
-            Dim consulta As New MySql.Data.MySqlClient.MySqlCommand
-
-
-            consulta.Connection = form1.DBCon
-
-            consulta.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
-            consulta.Parameters.AddWithValue("@id", Str(id_local))
-
-            consulta.CommandType = CommandType.Text
-            Dim reader As IDataReader
-
-            Try
-                reader = consulta.ExecuteReader()
-                While reader.Read()
-                    Try
-                        coddepartamenton.Text = reader("ID")
-                        descdepartamenton.Text = reader("descripcion")
-                        C_INSTM.Text = reader("Cod_Inst")
-                        K_MIFM.Text = reader("Key_mifare")
-                        guardep.Enabled = True
-                    Catch myerror As Exception
-                        MessageBox.Show(myerror.Message)
-                        form1.DBCon.Close()
-                        Return
-                    End Try
-
-                End While
-            Catch myerror As Exception
-                MessageBox.Show(myerror.Message)
-            End Try
-            form1.DBCon.Close()
-        End If
-    End Sub
-
-
     Private Sub guardep_Click(sender As Object, e As EventArgs) Handles guardep.Click
         ' An empty description blocks the save.
         If descdepartamenton.Text = "" Then
@@ -213,62 +100,6 @@ Public Class locales
 
     Private Sub locales_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-    End Sub
-
-    Private Sub DataGrid2_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid2.CellDoubleClick
-        If e.RowIndex >= 0 Then
-            Dim row As DataGridViewRow
-            row = Me.DataGrid2.Rows(e.RowIndex)
-            Dim id_local As Object = row.Cells(0).Value
-            Dim Abierto As Boolean = True
-            If Not form1.DBCon Is Nothing Then
-                form1.DBCon.Close()
-            End If
-
-            Try
-                form1.DBCon.Open()
-
-                C_INSTM.Text = "0000"
-                K_MIFM.Text = "FFFFFFFFFFFF"
-
-
-            Catch myerror As MySql.Data.MySqlClient.MySqlException
-                MsgBox(myerror.Message)
-                Abierto = False
-            End Try
-            If Not Abierto Then Exit Sub
-            Dim consulta As New MySql.Data.MySqlClient.MySqlCommand
-
-
-            consulta.Connection = form1.DBCon
-
-            consulta.CommandText = "SELECT * FROM `locales` WHERE `ID`=@id;"
-            consulta.Parameters.AddWithValue("@id", Str(id_local))
-
-            consulta.CommandType = CommandType.Text
-            Dim reader As IDataReader
-
-            Try
-                reader = consulta.ExecuteReader()
-                While reader.Read()
-                    Try
-                        coddepartamenton.Text = reader("ID")
-                        descdepartamenton.Text = reader("descripcion")
-                        C_INSTM.Text = reader("Cod_Inst")
-                        K_MIFM.Text = reader("Key_mifare")
-                        guardep.Enabled = True
-                    Catch myerror As Exception
-                        MessageBox.Show(myerror.Message)
-                        form1.DBCon.Close()
-                        Return
-                    End Try
-
-                End While
-            Catch myerror As Exception
-                MessageBox.Show(myerror.Message)
-            End Try
-            form1.DBCon.Close()
-        End If
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click

@@ -34,10 +34,10 @@ Public Class tpvs
     End Sub
 
     ''' <summary>
-    ''' Loads the clicked terminal into the edit fields, looking it up by the ID in the first grid
-    ''' column.
+    ''' Loads the clicked or double-clicked terminal into the edit fields, looking it up by the ID
+    ''' in the first grid column.
     ''' </summary>
-    Private Sub DataGrid3_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid3.CellContentClick
+    Private Sub DataGrid3_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid3.CellContentClick, DataGrid3.CellContentDoubleClick, DataGrid3.CellDoubleClick
         ' Header cells report row -1 and have no terminal to load.
         If e.RowIndex < 0 Then Exit Sub
 
@@ -91,55 +91,6 @@ Public Class tpvs
         form1.DBCon.Close()
     End Sub
 
-    ''' <summary>
-    ''' Same lookup as a single click, for double-clicks on cell content.
-    ''' </summary>
-    Private Sub DataGrid3_CellContentDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid3.CellContentDoubleClick
-        If e.RowIndex < 0 Then Exit Sub
-
-        Dim selectedVal As Object = DataGrid3.Rows(e.RowIndex).Cells(0).Value
-        Dim working As Boolean = True
-        '////sql conect
-        If form1.DBCon IsNot Nothing Then
-            form1.DBCon.Close()
-        End If
-
-        Try
-            form1.DBCon.Open()
-        Catch myerror As MySqlException
-            MsgBox(myerror.Message)
-            form1.gestion_de_error(myerror.Message)
-            working = False
-        End Try
-        If Not working Then Exit Sub
-        Dim command As New MySqlCommand
-        command.Connection = form1.DBCon
-        command.CommandText = "SELECT * FROM `tpv` WHERE `ID`=@id;"
-        command.Parameters.AddWithValue("@id", Str(selectedVal))
-        command.CommandType = CommandType.Text
-        Try
-            Dim r As IDataReader = command.ExecuteReader()
-            While r.Read
-                Try
-                    codseccionn.Text = r!ID
-                    depsecn.SelectedIndex = Val(r!N_Local)
-                    descseccionn.Text = r!descripcion
-
-                    guarsec.Enabled = True
-                Catch ex As Exception
-                    MessageBox.Show(ex.Message)
-                    form1.gestion_de_error(ex.Message)
-                    form1.DBCon.Close()
-                    Return
-                End Try
-            End While
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-            form1.gestion_de_error(ex.Message)
-        End Try
-        form1.DBCon.Close()
-    End Sub
-
     Private Sub ComboBox1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles depsecn.KeyPress
         e.KeyChar = ""
     End Sub
@@ -164,55 +115,6 @@ Public Class tpvs
 
     Private Sub tpvs_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-    End Sub
-
-    ''' <summary>
-    ''' Same lookup again, for double-clicks anywhere in a cell.
-    ''' </summary>
-    Private Sub DataGrid3_CellDoubleClick(sender As Object, e As DataGridViewCellEventArgs) Handles DataGrid3.CellDoubleClick
-        If e.RowIndex < 0 Then Exit Sub
-
-        Dim selectedVal As Object = DataGrid3.Rows(e.RowIndex).Cells(0).Value
-        Dim working As Boolean = True
-        '////sql conect
-        If form1.DBCon IsNot Nothing Then
-            form1.DBCon.Close()
-        End If
-
-        Try
-            form1.DBCon.Open()
-        Catch myerror As MySqlException
-            MsgBox(myerror.Message)
-            form1.gestion_de_error(myerror.Message)
-            working = False
-        End Try
-        If Not working Then Exit Sub
-        Dim command As New MySqlCommand
-        command.Connection = form1.DBCon
-        command.CommandText = "SELECT * FROM `tpv` WHERE `ID`=@id;"
-        command.Parameters.AddWithValue("@id", Str(selectedVal))
-        command.CommandType = CommandType.Text
-        Try
-            Dim r As IDataReader = command.ExecuteReader()
-            While r.Read
-                Try
-                    codseccionn.Text = r!ID
-                    depsecn.SelectedIndex = Val(r!N_Local)
-                    descseccionn.Text = r!descripcion
-
-                    guarsec.Enabled = True
-                Catch ex As Exception
-                    MessageBox.Show(ex.Message)
-                    form1.gestion_de_error(ex.Message)
-                    form1.DBCon.Close()
-                    Return
-                End Try
-            End While
-        Catch ex As Exception
-            MessageBox.Show(ex.Message)
-            form1.gestion_de_error(ex.Message)
-        End Try
-        form1.DBCon.Close()
     End Sub
 
     Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click

@@ -47,7 +47,7 @@ Public Class usuarios
         Me.Hide()
     End Sub
 
-    Private Sub DataGrid4_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid4.CellClick
+    Private Sub DataGrid4_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid4.CellClick, DataGrid4.CellContentClick, DataGrid4.CellContentDoubleClick, DataGrid4.CellDoubleClick
         ' Clicks on the column header arrive with RowIndex -1 and must not index Rows.
         If e.RowIndex < 0 Then Return
         Dim idp As Object
@@ -56,39 +56,6 @@ Public Class usuarios
         If idp Is Nothing OrElse idp.ToString = "" Then Return
         ' Str gives a non-negative number a leading space for the sign, so Trim is needed. For
         ' example, Str(42) gives " 42", which becomes "42".
-        a_modificar = Str(idp)
-        a_modificar = a_modificar.Trim
-        desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
-        desc_a_modificar = desc_a_modificar.Trim
-    End Sub
-
-    Private Sub DataGrid4_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid4.CellContentClick
-        If e.RowIndex < 0 Then Return
-        Dim idp As Object
-        idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        If idp Is Nothing OrElse idp.ToString = "" Then Return
-        a_modificar = Str(idp)
-        a_modificar = a_modificar.Trim
-        desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
-        desc_a_modificar = desc_a_modificar.Trim
-    End Sub
-
-    Private Sub DataGrid4_CellContentDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid4.CellContentDoubleClick
-        If e.RowIndex < 0 Then Return
-        Dim idp As Object
-        idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        If idp Is Nothing OrElse idp.ToString = "" Then Return
-        a_modificar = Str(idp)
-        a_modificar = a_modificar.Trim
-        desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
-        desc_a_modificar = desc_a_modificar.Trim
-    End Sub
-
-    Private Sub DataGrid4_CellDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGrid4.CellDoubleClick
-        If e.RowIndex < 0 Then Return
-        Dim idp As Object
-        idp = DataGrid4.Rows.Item(e.RowIndex).Cells(0).Value()
-        If idp Is Nothing OrElse idp.ToString = "" Then Return
         a_modificar = Str(idp)
         a_modificar = a_modificar.Trim
         desc_a_modificar = DataGrid4.Rows.Item(e.RowIndex).Cells(1).Value()
@@ -120,7 +87,7 @@ Public Class usuarios
 
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click, EliminarToolStripMenuItem.Click, Eliminar.Click
         If a_modificar = "" Then
             MsgBox("Seleccione Usuario a Eliminar")
             Exit Sub
@@ -159,40 +126,6 @@ Public Class usuarios
 
         End If
 
-    End Sub
-
-    Private Sub EliminarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EliminarToolStripMenuItem.Click, Eliminar.Click
-        If a_modificar = "" Then
-            MsgBox("Seleccione Usuario a Eliminar")
-            Exit Sub
-        End If
-
-        If MessageBox.Show("¿Desea eliminar al usuario " + desc_a_modificar + " con ID " + a_modificar + " ?", "NorteGuard - Eliminacion de Usuario", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = DialogResult.Yes Then
-            If form1.DBCon Is Nothing = False Then form1.DBCon.Close()
-            Try
-                form1.DBCon.Open()
-                Dim queryString As String = "DELETE FROM usuarios WHERE id = @id;"
-                Dim myCommand As New MySql.Data.MySqlClient.MySqlCommand()
-                myCommand.CommandText = queryString
-                myCommand.CommandType = CommandType.Text
-                myCommand.Parameters.AddWithValue("@id", a_modificar)
-                myCommand.Connection = form1.DBCon
-                myCommand.ExecuteNonQuery()
-            Catch myerror As MySqlException
-                MsgBox(myerror.Message)
-                form1.gestion_de_error(myerror.Message)
-                Exit Sub
-            Finally
-                form1.DBCon.Close()
-            End Try
-            form1.insertar_notificacion("Eliminado usuario : " + desc_a_modificar + " con ID " + a_modificar, "0")
-            a_modificar = ""
-
-            MsgBox("Datos Eliminado")
-            form1.showgridbus_vend(que.Text)
-        Else
-
-        End If
     End Sub
 
     Private Sub ExportarAExcelToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportarAExcelToolStripMenuItem.Click, ExportarmeAExcelToolStripMenuItem.Click
